@@ -1,0 +1,15 @@
+Public Class Form1
+    Private lastText As String
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If My.Computer.Clipboard.ContainsText AndAlso My.Computer.Clipboard.GetText <> lastText Then
+            lastText = My.Computer.Clipboard.GetText
+            clipboardview.ListBox1.Items.Add(lastText)
+        End If
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        clipboardview.Show()
+        clipboardview.WindowState = FormWindowState.Normal
+    End Sub
+End Class
