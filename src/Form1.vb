@@ -2,9 +2,10 @@ Public Class Form1
     Private lastText As String
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If My.Computer.Clipboard.ContainsText AndAlso My.Computer.Clipboard.GetText <> lastText Then
-            lastText = My.Computer.Clipboard.GetText
-            clipboardview.ListBox1.Items.Add(lastText)
+        Dim copied = My.Computer.Clipboard.GetText
+        If My.Computer.Clipboard.ContainsText AndAlso copied <> lastText Then
+            lastText = copied
+            clipboardview.ListBox1.Items.Add(copied)
         End If
     End Sub
 
