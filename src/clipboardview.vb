@@ -6,7 +6,9 @@ Public Class clipboardview
     End Sub
 
     Private Sub clipboardview_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Cancelling the close keeps this instance and its list alive; the form is only hidden.
+        ' Cancelling the user's close keeps this instance and its list alive; the form is only hidden.
+        ' Any other close (application exit, shutdown, log off) goes ahead.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.WindowState = FormWindowState.Minimized
         Me.Hide()

@@ -23,16 +23,24 @@ Public Class JobTests
         MyProject.Forms.Form1.Close()
     End Sub
 
-    <Fact> Sub StartShowsForm1AndClosingItEndsTheProgram()
+    Private Shared Sub ExitWithTheViewOpen(sender As Object, e As EventArgs)
+        If Not MyProject.Forms.Form1.Visible Then Return
+        RemoveHandler Application.Idle, AddressOf ExitWithTheViewOpen
+        MyProject.Forms.Form1.Button1.PerformClick()
+        Application.Exit()
+    End Sub
+
+    <Theory, InlineData(False), InlineData(True)> Sub StartShowsForm1AndClosingItEndsTheProgram(byExit As Boolean)
         Dim failure As Exception = Nothing
         Dim program As New Threading.Thread(Sub()
-                                                AddHandler Application.Idle, AddressOf CloseForm1WithTheViewHidden
+                                                AddHandler Application.Idle, If(byExit, AddressOf ExitWithTheViewOpen, New EventHandler(AddressOf CloseForm1WithTheViewHidden))
                                                 Try
                                                     MyProject.Application.Run(New String() {})
                                                 Catch ex As Exception
                                                     failure = ex
                                                 End Try
                                             End Sub)
+        program.IsBackground = True
         program.Start()
         Assert.True(program.Join(20000))
         Assert.Null(failure)
